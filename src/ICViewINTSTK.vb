@@ -168,16 +168,16 @@ Public Class ICViewINTSTK
             .Columns("brancode").Width = 35
             .Columns("doctype").Width = 50
             .Columns("docno").Width = 150
-            .Columns("EstArrivalDate").Width = 150
-            .Columns("ItemCode").Width = 70
-            .Columns("ItemDesc").Width = 200
-            .Columns("IntransitQty").Width = 100
-            .Columns("ReleaseQty").Width = 100
-            .Columns("BalanceQty").Width = 100
+            .Columns("estarrivaldate").Width = 150
+            .Columns("itemcode").Width = 70
+            .Columns("itemdesc").Width = 200
+            .Columns("intransitqty").Width = 100
+            .Columns("releaseqty").Width = 100
+            .Columns("balanceqty").Width = 100
 
-            .Columns("IntransitQty").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-            .Columns("ReleaseQty").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-            .Columns("BalanceQty").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+            .Columns("intransitqty").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+            .Columns("releaseqty").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+            .Columns("balanceqty").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
 
         End With
         Me.Cursor = Cursors.Default
