@@ -83,8 +83,8 @@ Public Class ICViewINTSTK
             End If
         End If
         cmdSwBranch.Text = iBranch & " - " & sBranName
-        ' Changing this text raises stockstatus_TextChanged, which runs ShowReport. The call on
-        ' the next line then runs it a second time.
+        ' Changing this text raises stockstatus_TextChanged (under Mono stockstatus_SelectedIndexChanged),
+        ' which runs ShowReport. The call on the next line then runs it a second time.
         stockstatus.Text = "INTRANSIT"
         ShowReport()
     End Sub
@@ -420,6 +420,8 @@ Public Class ICViewINTSTK
 
 
     Private Sub stockstatus_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles stockstatus.SelectedIndexChanged
+        ' Mono raises no TextChanged when the choice of a drop-down list changes, only this event.
+        ShowReport()
     End Sub
 
     Private Sub stockstatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles stockstatus.TextChanged
