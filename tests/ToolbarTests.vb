@@ -17,19 +17,24 @@ Public Class ToolbarTests
     Sub SwitchBranchTakesTheChosenBranch()
         Dim frm = OpenForm()
         Dim listed As String = ""
-        Answer("HelpList", Sub(f) DirectCast(f, HelpList).cmdCancel.PerformClick())
-        frm.cmdSwBranch.PerformClick()
-        Assert.Equal("1 - Head Office", frm.cmdSwBranch.Text)
-        Assert.Equal({"D1/IT1", "D2/IT2"}, Rows(frm))
-
         Answer("HelpList", Sub(f)
                                Dim look = DirectCast(f, HelpList)
-                               listed = look.DataGridView1.CurrentRow.Index & ":" & String.Join(",", look.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("brancode").Value & " " & r.Cells("brandesc").Value))
+                               listed = String.Join(",", look.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("brancode").Value & " " & r.Cells("brandesc").Value))
                                look.DataGridView1.CurrentCell = look.DataGridView1.Rows(1).Cells(0)
                                CallPrivate(look, "ProcessCmdKey", New Message(), Keys.Enter)
                            End Sub)
         frm.cmdSwBranch.PerformClick()
-        Assert.Equal("0:1 Head Office,2 North", listed)
+        Assert.Equal("1 Head Office,2 North", listed)
+        Assert.Equal("2 - North", frm.cmdSwBranch.Text)
+        Assert.Equal({"D3/IT4"}, Rows(frm))
+
+        ' The look-up opens on the current branch; cancelling it leaves branch and list.
+        Answer("HelpList", Sub(f)
+                               listed = DirectCast(f, HelpList).DataGridView1.CurrentRow.Index
+                               DirectCast(f, HelpList).cmdCancel.PerformClick()
+                           End Sub)
+        frm.cmdSwBranch.PerformClick()
+        Assert.Equal("1", listed)
         Assert.Equal("2 - North", frm.cmdSwBranch.Text)
         Assert.Equal({"D3/IT4"}, Rows(frm))
     End Sub
