@@ -47,7 +47,6 @@ Public Class ListTests
         sAccess = "1110111"
         frm = OpenForm()
         Assert.False(frm.cmdPrnt.Visible)
-        frm.Close()
     End Sub
 
     <Fact>
@@ -57,7 +56,6 @@ Public Class ListTests
         Assert.Equal(2, frm.DataGridView1.RowCount)
         frm.cmdShowReport.PerformClick()
         Assert.Equal({"D1/IT1", "D1/IT5", "D4/IT6"}, Rows(frm))
-        frm.Close()
     End Sub
 
     <Fact>
