@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Sets the session values as the example does, against the local database that db/setup makes,
 ''' and opens and answers the forms as a user would.

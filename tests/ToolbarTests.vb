@@ -1,5 +1,3 @@
-Imports System.Text.RegularExpressions
-
 ''' <summary>
 ''' J5-J8: Switch Branch, Print, Export to Excel and Update Intransit Stock, from the loaded form.
 ''' </summary>
