@@ -74,7 +74,7 @@ Public Module GlobalModule
     ''' Writes the grid's visible columns as comma-separated text: the header texts, then one line
     ''' per row with the values shown. A value holding a comma, quote or line break is quoted.
     ''' </summary>
-    Public Sub ExportToCsV(ByVal grid As DataGridView, ByVal fileName As String)
+    Public Sub ExportToCsv(ByVal grid As DataGridView, ByVal fileName As String)
         Dim columns = grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).ToList()
         Dim lines As New List(Of String)
         lines.Add(String.Join(",", columns.Select(Function(c) CsvField(c.HeaderText))))

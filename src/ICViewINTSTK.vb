@@ -42,7 +42,7 @@ Public Class ICViewINTSTK
         End Select
     End Function
 
-    Private Sub GLTranlist_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ICViewINTSTK_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim dtADBranch As DataTable
         Dim iBranch As Integer
         Dim sBranName As String
@@ -231,7 +231,7 @@ Public Class ICViewINTSTK
         End If
     End Sub
 
-    Private Sub GLTranlist_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub ICViewINTSTK_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -246,7 +246,7 @@ Public Class ICViewINTSTK
         UpdateRelease()
     End Sub
 
-    Private Sub CompanyProfileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompanyProfileToolStripMenuItem.Click
+    Private Sub ExportToExcelToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportToExcelToolStripMenuItem.Click
         If DataGridView1.Rows.Count <= 0 Then
             MsgBox("No Data Exist to Export!")
             Exit Sub
@@ -255,7 +255,7 @@ Public Class ICViewINTSTK
         fdlg.Filter = "Excel Documents (*.xls)|*.xls"
         fdlg.FileName = Trim(Me.Name) & ".xls"
         If fdlg.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ExportToCsV(DataGridView1, fdlg.FileName)
+            ExportToCsv(DataGridView1, fdlg.FileName)
         Else
             Exit Sub
         End If
@@ -282,7 +282,7 @@ Public Class ICViewINTSTK
         fdlg.Filter = "Excel Documents (*.xls)|*.xls"
         fdlg.FileName = Trim(Me.Name) & ".xls"
         If fdlg.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ExportToCsV(DataGridView1, fdlg.FileName)
+            ExportToCsv(DataGridView1, fdlg.FileName)
         Else
             Exit Sub
         End If

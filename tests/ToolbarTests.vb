@@ -59,7 +59,7 @@ Public Class ToolbarTests
     Sub ExportWritesTheGridAsCommaSeparatedText()
         Dim frm = OpenForm()
         Dim file As String = IO.Path.GetTempFileName()
-        ExportToCsV(frm.DataGridView1, file)
+        ExportToCsv(frm.DataGridView1, file)
         Dim lines = IO.File.ReadAllLines(file)
         Assert.Equal(3, lines.Length)
         Assert.Equal("S.No.,brancode,doctype,docno,estarrivaldate,itemcode,itemdesc,intransitqty,releaseqty,balanceqty", lines(0))
@@ -70,7 +70,7 @@ Public Class ToolbarTests
         Dim message As String = ""
         frm.finditemcode.Text = "none"
         Answer("MessageBoxForm", Sub(f) message = MessageText(f))
-        frm.CompanyProfileToolStripMenuItem.PerformClick()
+        frm.ExportToExcelToolStripMenuItem.PerformClick()
         Assert.Equal("No Data Exist to Export!", message)
     End Sub
 
