@@ -24,7 +24,7 @@ Public Class ICViewINTSTK
         Dim keyValue As Keys = msg.WParam.ToInt32()
         Select Case keyValue
             Case Keys.Enter
-                Dim activeControlName As String = Me.ActiveControl.GetType().Name.Trim().ToString().ToUpper()
+                Dim activeControlName As String = Me.ActiveControl.GetType().Name.ToUpper()
                 If activeControlName = "TextBox".ToUpper() Then
                     SendKeys.Send("{tab}")
                     Return True
@@ -53,8 +53,7 @@ Public Class ICViewINTSTK
         ' The version comes from the DLL of this assembly in sComponentPath. If that file is
         ' absent, the title shows "Ver. " with nothing after it.
         If System.IO.File.Exists(sComponentPath & "\" & sFile) Then
-            Dim oAssemblyInfo = FileVersionInfo.GetVersionInfo(sComponentPath & "\" & sFile)
-            sVersion = oAssemblyInfo.FileVersion.ToString
+            sVersion = FileVersionInfo.GetVersionInfo(sComponentPath & "\" & sFile).FileVersion
         End If
         Me.Text = sMenudesc & " @ " & sCompName & " (" & sUserId & ") Ver. " & sVersion
 
@@ -144,7 +143,6 @@ Public Class ICViewINTSTK
         ' Reordering the select list changes the sort.
         mQuery = mQuery & "order by 1,2,3,4,5,6 "
 
-        dtTable = New DataTable("RptTable")
         dtTable = getdataseq(dsnCompType, dsnCompStr, mQuery)
 
         DataGridView1.DataSource = dtTable.DefaultView
@@ -219,8 +217,7 @@ Public Class ICViewINTSTK
         ' Values 1 and 2 both show the same HTML in a dialog.
         If destout = 1 Or destout = 2 Then
             Me.Cursor = Cursors.Default
-            Dim newHTMLstring As String = ""
-            newHTMLstring = ConvertToHtmlFile()
+            Dim newHTMLstring As String = ConvertToHtmlFile()
             Me.Cursor = Cursors.Default
 
             Dim frm As New ShowHTMLRpt()
@@ -294,7 +291,6 @@ Public Class ICViewINTSTK
     ''' </summary>
     Private Function ConvertToHtmlFile() As String
 
-        Dim mStr As String = ""
         Dim sb As New StringBuilder()
         sb.Append("<html xmlns='http://www.w3.org/1999/xhtml'>")
 
@@ -310,11 +306,6 @@ Public Class ICViewINTSTK
 
         sb.Append("<body>")
         sb.Append("<center><h3>Intransit/Released Stock</center></h3>")
-
-        Dim CellName As String = ""
-        CellName = "ROWID,BRANCODE,DOCTYPE,DOCNO,STOCKRECDATE,ITEMCODE,ITEMDESC,INTRANSITQTY,RELEASEQTY,BALANCEQTY"
-        Dim GridName As String = ""
-        GridName = "ROWID,INTRANSITQTY,RELEASEQTY,BALANCEQTY"
 
         sb.Append("<p class='ex1'>")
         sb.Append("<table width='100%' align='center' border='1px' cellpadding='5' cellspacing='0' ")
@@ -405,8 +396,7 @@ Public Class ICViewINTSTK
         sb.Append("</body>")
         sb.Append("</html>")
 
-        mStr = sb.ToString
-        Return mStr
+        Return sb.ToString
 
     End Function
 
@@ -448,15 +438,11 @@ Public Class ICViewINTSTK
             End If
             Exit Sub
         End If
-        If CInt(DataGridView1.CurrentRow.Index) >= 0 Then
-            Dim bkdocno As String
-            With DataGridView1
-                ' Only the document number is passed on, not the item, so the dialog works on the
-                ' whole document.
-                bkdocno = DataGridView1.Rows(.CurrentRow.Index).Cells("docno").Value
-            End With
+        If DataGridView1.CurrentRow.Index >= 0 Then
             sLinkBranch = CInt(Val(brancode.Text))
-            sLinkDoc = bkdocno
+            ' Only the document number is passed on, not the item, so the dialog works on the
+            ' whole document.
+            sLinkDoc = DataGridView1.CurrentRow.Cells("docno").Value
             MWMSRel_update = False
             Dim objMWMSRel As New ICViewINTSTKupdt()
             With objMWMSRel
