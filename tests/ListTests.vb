@@ -1,5 +1,5 @@
 ''' <summary>
-''' J1-J4 and J9-J11: opening the in-transit list, its filters, Show, Close, Enter and the item
+''' Opening the in-transit list, its filters, Show, Close, Enter and the item
 ''' master look-ups.
 ''' </summary>
 Public Class ListTests

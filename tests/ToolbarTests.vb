@@ -1,5 +1,5 @@
 ''' <summary>
-''' J5-J8: Switch Branch, Print, Export to Excel and Update Intransit Stock, from the loaded form.
+''' Switch Branch, Print, Export to Excel and Update Intransit Stock, from the loaded form.
 ''' </summary>
 Public Class ToolbarTests
     Inherits FormTest
